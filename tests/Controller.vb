@@ -1,0 +1,69 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Attaches the controller stand-in (stubs/ftd2xx) with a given memory and reads back what the program
+''' sent it; opens the main window as modMain does, in a fresh working folder.
+''' </summary>
+Public Module Controller
+    Public ReadOnly Example As String() = {"Sn 0 Filter", "Se 0 0 Open", "Se 0 1 Closed", "Se 0 2 Half",
+                                           "Sn 1 Shutter", "Se 1 0 Blocked", "Se 1 1 Passing", "Sn 2 Lamp"}
+    Private logFile As String
+
+    Public Sub Attach(ByVal ParamArray state As String())
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "dravirio-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+        File.WriteAllLines(Path.Combine(folder, "state"), state)
+        logFile = Path.Combine(folder, "log")
+        Environment.SetEnvironmentVariable("DRAVIRIO_STATE", Path.Combine(folder, "state"))
+        Environment.SetEnvironmentVariable("DRAVIRIO_LOG", logFile)
+        ' Each start of the program begins with these.
+        QuateVia.frmMain.servoNames = {"Servo 0", "Servo 1", "Servo 2", "Servo 3", "Servo 4", "Servo 5", "Servo 6", "Servo 7"}
+        QuateVia.frmMain.servoPositionNames = New String(7, 7) {}
+        QuateVia.frmMain.servoPositionNumber = New Integer(7) {}
+    End Sub
+
+    Public Sub Detach()
+        Attach()
+        Environment.SetEnvironmentVariable("DRAVIRIO_STATE", Nothing)
+    End Sub
+
+    ''' <summary>The commands the program sent since the last call.</summary>
+    Public Function Sent() As List(Of String)
+        If Not File.Exists(logFile) Then Return New List(Of String)
+        Dim lines As New List(Of String)(File.ReadAllLines(logFile))
+        File.Delete(logFile)
+        Return lines
+    End Function
+
+    Public Function OpenMainWindow() As QuateVia.frmMain
+        Dim frm As New QuateVia.frmMain
+        frm.Show()
+        Return frm
+    End Function
+
+    ''' <summary>
+    ''' Runs action while closing every message box that opens, and returns their texts.
+    ''' </summary>
+    Public Function MessagesWhile(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If box.GetType().Name = "MessageBoxForm" Then
+                                           texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                                           box.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+End Module
