@@ -817,7 +817,7 @@ Public Class frmMain
         Dim blnCompleteList As Boolean = True
         For i As Integer = 0 To numServoConfigurations - 1
             If blnCompleteList Then
-                If servoConfig.configurationNames(i).Length > 0 Then
+                If Len(servoConfig.configurationNames(i)) > 0 Then
                     cboServoConfigurations.Items.Add(servoConfig.configurationNames(i))
                 Else
                     blnCompleteList = False
