@@ -491,8 +491,8 @@ Partial Public Class frmServoConfigurations
         txtServoConfig7.Text = frmMain.servoConfig.configurationNames(7)
 
         ' Set the servo positions for configuration #0
-        If ((cboConfig0Servo0.Items.Count >= frmMain.servoConfig.servoPositions(0, 0)) And (cboConfig0Servo0.Items.Count > 0)) Then
-            ' This line runs only when the list is non-empty and the stored index is no larger
+        If ((cboConfig0Servo0.Items.Count > frmMain.servoConfig.servoPositions(0, 0)) And (cboConfig0Servo0.Items.Count > 0)) Then
+            ' This line runs only when the list is non-empty and the stored index is smaller
             ' than its item count. For any other stored value the first entry chosen earlier stays
             ' selected. Example: with 5 items, a stored 3 selects the fourth name, and a stored 9
             ' is skipped so the list stays on item 0. VB's And evaluates both tests every time;
@@ -501,217 +501,217 @@ Partial Public Class frmServoConfigurations
         End If
         ' The stored value is a combobox item index. Where blank names were skipped, it counts
         ' only the names that were actually added.
-        If ((cboConfig0Servo1.Items.Count >= frmMain.servoConfig.servoPositions(0, 1)) And (cboConfig0Servo1.Items.Count > 0)) Then
+        If ((cboConfig0Servo1.Items.Count > frmMain.servoConfig.servoPositions(0, 1)) And (cboConfig0Servo1.Items.Count > 0)) Then
             cboConfig0Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(0, 1)
         End If
-        If ((cboConfig0Servo2.Items.Count >= frmMain.servoConfig.servoPositions(0, 2)) And (cboConfig0Servo2.Items.Count > 0)) Then
+        If ((cboConfig0Servo2.Items.Count > frmMain.servoConfig.servoPositions(0, 2)) And (cboConfig0Servo2.Items.Count > 0)) Then
             cboConfig0Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(0, 2)
         End If
-        If ((cboConfig0Servo3.Items.Count >= frmMain.servoConfig.servoPositions(0, 3)) And (cboConfig0Servo3.Items.Count > 0)) Then
+        If ((cboConfig0Servo3.Items.Count > frmMain.servoConfig.servoPositions(0, 3)) And (cboConfig0Servo3.Items.Count > 0)) Then
             cboConfig0Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(0, 3)
         End If
-        If ((cboConfig0Servo4.Items.Count >= frmMain.servoConfig.servoPositions(0, 4)) And (cboConfig0Servo4.Items.Count > 0)) Then
+        If ((cboConfig0Servo4.Items.Count > frmMain.servoConfig.servoPositions(0, 4)) And (cboConfig0Servo4.Items.Count > 0)) Then
             cboConfig0Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(0, 4)
         End If
-        If ((cboConfig0Servo5.Items.Count >= frmMain.servoConfig.servoPositions(0, 5)) And (cboConfig0Servo5.Items.Count > 0)) Then
+        If ((cboConfig0Servo5.Items.Count > frmMain.servoConfig.servoPositions(0, 5)) And (cboConfig0Servo5.Items.Count > 0)) Then
             cboConfig0Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(0, 5)
         End If
-        If ((cboConfig0Servo6.Items.Count >= frmMain.servoConfig.servoPositions(0, 6)) And (cboConfig0Servo6.Items.Count > 0)) Then
+        If ((cboConfig0Servo6.Items.Count > frmMain.servoConfig.servoPositions(0, 6)) And (cboConfig0Servo6.Items.Count > 0)) Then
             cboConfig0Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(0, 6)
         End If
-        If ((cboConfig0Servo7.Items.Count >= frmMain.servoConfig.servoPositions(0, 7)) And (cboConfig0Servo7.Items.Count > 0)) Then
+        If ((cboConfig0Servo7.Items.Count > frmMain.servoConfig.servoPositions(0, 7)) And (cboConfig0Servo7.Items.Count > 0)) Then
             cboConfig0Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(0, 7)
         End If
 
         ' Set the servo positions for configuration #1
-        If ((cboConfig1Servo0.Items.Count >= frmMain.servoConfig.servoPositions(1, 0)) And (cboConfig1Servo0.Items.Count > 0)) Then
+        If ((cboConfig1Servo0.Items.Count > frmMain.servoConfig.servoPositions(1, 0)) And (cboConfig1Servo0.Items.Count > 0)) Then
             ' The first index of servoPositions selects the preset and the second selects the
             ' actuator. So (1, 3) is preset 1, actuator 3, shown in cboConfig1Servo3.
             cboConfig1Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(1, 0)
         End If
-        If ((cboConfig1Servo1.Items.Count >= frmMain.servoConfig.servoPositions(1, 1)) And (cboConfig1Servo1.Items.Count > 0)) Then
+        If ((cboConfig1Servo1.Items.Count > frmMain.servoConfig.servoPositions(1, 1)) And (cboConfig1Servo1.Items.Count > 0)) Then
             cboConfig1Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(1, 1)
         End If
-        If ((cboConfig1Servo2.Items.Count >= frmMain.servoConfig.servoPositions(1, 2)) And (cboConfig1Servo2.Items.Count > 0)) Then
+        If ((cboConfig1Servo2.Items.Count > frmMain.servoConfig.servoPositions(1, 2)) And (cboConfig1Servo2.Items.Count > 0)) Then
             cboConfig1Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(1, 2)
         End If
-        If ((cboConfig1Servo3.Items.Count >= frmMain.servoConfig.servoPositions(1, 3)) And (cboConfig1Servo3.Items.Count > 0)) Then
+        If ((cboConfig1Servo3.Items.Count > frmMain.servoConfig.servoPositions(1, 3)) And (cboConfig1Servo3.Items.Count > 0)) Then
             cboConfig1Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(1, 3)
         End If
-        If ((cboConfig1Servo4.Items.Count >= frmMain.servoConfig.servoPositions(1, 4)) And (cboConfig1Servo4.Items.Count > 0)) Then
+        If ((cboConfig1Servo4.Items.Count > frmMain.servoConfig.servoPositions(1, 4)) And (cboConfig1Servo4.Items.Count > 0)) Then
             cboConfig1Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(1, 4)
         End If
-        If ((cboConfig1Servo5.Items.Count >= frmMain.servoConfig.servoPositions(1, 5)) And (cboConfig1Servo5.Items.Count > 0)) Then
+        If ((cboConfig1Servo5.Items.Count > frmMain.servoConfig.servoPositions(1, 5)) And (cboConfig1Servo5.Items.Count > 0)) Then
             cboConfig1Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(1, 5)
         End If
-        If ((cboConfig1Servo6.Items.Count >= frmMain.servoConfig.servoPositions(1, 6)) And (cboConfig1Servo6.Items.Count > 0)) Then
+        If ((cboConfig1Servo6.Items.Count > frmMain.servoConfig.servoPositions(1, 6)) And (cboConfig1Servo6.Items.Count > 0)) Then
             cboConfig1Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(1, 6)
         End If
-        If ((cboConfig1Servo7.Items.Count >= frmMain.servoConfig.servoPositions(1, 7)) And (cboConfig1Servo7.Items.Count > 0)) Then
+        If ((cboConfig1Servo7.Items.Count > frmMain.servoConfig.servoPositions(1, 7)) And (cboConfig1Servo7.Items.Count > 0)) Then
             cboConfig1Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(1, 7)
         End If
 
         ' Set the servo positions for configuration #2
-        If ((cboConfig2Servo0.Items.Count >= frmMain.servoConfig.servoPositions(2, 0)) And (cboConfig2Servo0.Items.Count > 0)) Then
+        If ((cboConfig2Servo0.Items.Count > frmMain.servoConfig.servoPositions(2, 0)) And (cboConfig2Servo0.Items.Count > 0)) Then
             ' Preset 2 uses row 2 of servoPositions, with the same guard and the same fallback to
             ' the first entry.
             cboConfig2Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(2, 0)
         End If
-        If ((cboConfig2Servo1.Items.Count >= frmMain.servoConfig.servoPositions(2, 1)) And (cboConfig2Servo1.Items.Count > 0)) Then
+        If ((cboConfig2Servo1.Items.Count > frmMain.servoConfig.servoPositions(2, 1)) And (cboConfig2Servo1.Items.Count > 0)) Then
             cboConfig2Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(2, 1)
         End If
-        If ((cboConfig2Servo2.Items.Count >= frmMain.servoConfig.servoPositions(2, 2)) And (cboConfig2Servo2.Items.Count > 0)) Then
+        If ((cboConfig2Servo2.Items.Count > frmMain.servoConfig.servoPositions(2, 2)) And (cboConfig2Servo2.Items.Count > 0)) Then
             cboConfig2Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(2, 2)
         End If
-        If ((cboConfig2Servo3.Items.Count >= frmMain.servoConfig.servoPositions(2, 3)) And (cboConfig2Servo3.Items.Count > 0)) Then
+        If ((cboConfig2Servo3.Items.Count > frmMain.servoConfig.servoPositions(2, 3)) And (cboConfig2Servo3.Items.Count > 0)) Then
             cboConfig2Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(2, 3)
         End If
-        If ((cboConfig2Servo4.Items.Count >= frmMain.servoConfig.servoPositions(2, 4)) And (cboConfig2Servo4.Items.Count > 0)) Then
+        If ((cboConfig2Servo4.Items.Count > frmMain.servoConfig.servoPositions(2, 4)) And (cboConfig2Servo4.Items.Count > 0)) Then
             cboConfig2Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(2, 4)
         End If
-        If ((cboConfig2Servo5.Items.Count >= frmMain.servoConfig.servoPositions(2, 5)) And (cboConfig2Servo5.Items.Count > 0)) Then
+        If ((cboConfig2Servo5.Items.Count > frmMain.servoConfig.servoPositions(2, 5)) And (cboConfig2Servo5.Items.Count > 0)) Then
             cboConfig2Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(2, 5)
         End If
-        If ((cboConfig2Servo6.Items.Count >= frmMain.servoConfig.servoPositions(2, 6)) And (cboConfig2Servo6.Items.Count > 0)) Then
+        If ((cboConfig2Servo6.Items.Count > frmMain.servoConfig.servoPositions(2, 6)) And (cboConfig2Servo6.Items.Count > 0)) Then
             cboConfig2Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(2, 6)
         End If
-        If ((cboConfig2Servo7.Items.Count >= frmMain.servoConfig.servoPositions(2, 7)) And (cboConfig2Servo7.Items.Count > 0)) Then
+        If ((cboConfig2Servo7.Items.Count > frmMain.servoConfig.servoPositions(2, 7)) And (cboConfig2Servo7.Items.Count > 0)) Then
             cboConfig2Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(2, 7)
         End If
 
         ' Set the servo positions for configuration #3
-        If ((cboConfig3Servo0.Items.Count >= frmMain.servoConfig.servoPositions(3, 0)) And (cboConfig3Servo0.Items.Count > 0)) Then
+        If ((cboConfig3Servo0.Items.Count > frmMain.servoConfig.servoPositions(3, 0)) And (cboConfig3Servo0.Items.Count > 0)) Then
             ' Preset 3 uses row 3 of servoPositions, with the same guard and fallback.
             cboConfig3Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(3, 0)
         End If
-        If ((cboConfig3Servo1.Items.Count >= frmMain.servoConfig.servoPositions(3, 1)) And (cboConfig3Servo1.Items.Count > 0)) Then
+        If ((cboConfig3Servo1.Items.Count > frmMain.servoConfig.servoPositions(3, 1)) And (cboConfig3Servo1.Items.Count > 0)) Then
             cboConfig3Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(3, 1)
         End If
-        If ((cboConfig3Servo2.Items.Count >= frmMain.servoConfig.servoPositions(3, 2)) And (cboConfig3Servo2.Items.Count > 0)) Then
+        If ((cboConfig3Servo2.Items.Count > frmMain.servoConfig.servoPositions(3, 2)) And (cboConfig3Servo2.Items.Count > 0)) Then
             cboConfig3Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(3, 2)
         End If
-        If ((cboConfig3Servo3.Items.Count >= frmMain.servoConfig.servoPositions(3, 3)) And (cboConfig3Servo3.Items.Count > 0)) Then
+        If ((cboConfig3Servo3.Items.Count > frmMain.servoConfig.servoPositions(3, 3)) And (cboConfig3Servo3.Items.Count > 0)) Then
             cboConfig3Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(3, 3)
         End If
-        If ((cboConfig3Servo4.Items.Count >= frmMain.servoConfig.servoPositions(3, 4)) And (cboConfig3Servo4.Items.Count > 0)) Then
+        If ((cboConfig3Servo4.Items.Count > frmMain.servoConfig.servoPositions(3, 4)) And (cboConfig3Servo4.Items.Count > 0)) Then
             cboConfig3Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(3, 4)
         End If
-        If ((cboConfig3Servo5.Items.Count >= frmMain.servoConfig.servoPositions(3, 5)) And (cboConfig3Servo5.Items.Count > 0)) Then
+        If ((cboConfig3Servo5.Items.Count > frmMain.servoConfig.servoPositions(3, 5)) And (cboConfig3Servo5.Items.Count > 0)) Then
             cboConfig3Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(3, 5)
         End If
-        If ((cboConfig3Servo6.Items.Count >= frmMain.servoConfig.servoPositions(3, 6)) And (cboConfig3Servo6.Items.Count > 0)) Then
+        If ((cboConfig3Servo6.Items.Count > frmMain.servoConfig.servoPositions(3, 6)) And (cboConfig3Servo6.Items.Count > 0)) Then
             cboConfig3Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(3, 6)
         End If
-        If ((cboConfig3Servo7.Items.Count >= frmMain.servoConfig.servoPositions(3, 7)) And (cboConfig3Servo7.Items.Count > 0)) Then
+        If ((cboConfig3Servo7.Items.Count > frmMain.servoConfig.servoPositions(3, 7)) And (cboConfig3Servo7.Items.Count > 0)) Then
             cboConfig3Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(3, 7)
         End If
 
         ' Set the servo positions for configuration #4
-        If ((cboConfig4Servo0.Items.Count >= frmMain.servoConfig.servoPositions(4, 0)) And (cboConfig4Servo0.Items.Count > 0)) Then
+        If ((cboConfig4Servo0.Items.Count > frmMain.servoConfig.servoPositions(4, 0)) And (cboConfig4Servo0.Items.Count > 0)) Then
             ' Preset 4 uses row 4 of servoPositions, with the same guard and fallback.
             cboConfig4Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(4, 0)
         End If
-        If ((cboConfig4Servo1.Items.Count >= frmMain.servoConfig.servoPositions(4, 1)) And (cboConfig4Servo1.Items.Count > 0)) Then
+        If ((cboConfig4Servo1.Items.Count > frmMain.servoConfig.servoPositions(4, 1)) And (cboConfig4Servo1.Items.Count > 0)) Then
             cboConfig4Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(4, 1)
         End If
-        If ((cboConfig4Servo2.Items.Count >= frmMain.servoConfig.servoPositions(4, 2)) And (cboConfig4Servo2.Items.Count > 0)) Then
+        If ((cboConfig4Servo2.Items.Count > frmMain.servoConfig.servoPositions(4, 2)) And (cboConfig4Servo2.Items.Count > 0)) Then
             cboConfig4Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(4, 2)
         End If
-        If ((cboConfig4Servo3.Items.Count >= frmMain.servoConfig.servoPositions(4, 3)) And (cboConfig4Servo3.Items.Count > 0)) Then
+        If ((cboConfig4Servo3.Items.Count > frmMain.servoConfig.servoPositions(4, 3)) And (cboConfig4Servo3.Items.Count > 0)) Then
             cboConfig4Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(4, 3)
         End If
-        If ((cboConfig4Servo4.Items.Count >= frmMain.servoConfig.servoPositions(4, 4)) And (cboConfig4Servo4.Items.Count > 0)) Then
+        If ((cboConfig4Servo4.Items.Count > frmMain.servoConfig.servoPositions(4, 4)) And (cboConfig4Servo4.Items.Count > 0)) Then
             cboConfig4Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(4, 4)
         End If
-        If ((cboConfig4Servo5.Items.Count >= frmMain.servoConfig.servoPositions(4, 5)) And (cboConfig4Servo5.Items.Count > 0)) Then
+        If ((cboConfig4Servo5.Items.Count > frmMain.servoConfig.servoPositions(4, 5)) And (cboConfig4Servo5.Items.Count > 0)) Then
             cboConfig4Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(4, 5)
         End If
-        If ((cboConfig4Servo6.Items.Count >= frmMain.servoConfig.servoPositions(4, 6)) And (cboConfig4Servo6.Items.Count > 0)) Then
+        If ((cboConfig4Servo6.Items.Count > frmMain.servoConfig.servoPositions(4, 6)) And (cboConfig4Servo6.Items.Count > 0)) Then
             cboConfig4Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(4, 6)
         End If
-        If ((cboConfig4Servo7.Items.Count >= frmMain.servoConfig.servoPositions(4, 7)) And (cboConfig4Servo7.Items.Count > 0)) Then
+        If ((cboConfig4Servo7.Items.Count > frmMain.servoConfig.servoPositions(4, 7)) And (cboConfig4Servo7.Items.Count > 0)) Then
             cboConfig4Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(4, 7)
         End If
 
         ' Set the servo positions for configuration #5
-        If ((cboConfig5Servo0.Items.Count >= frmMain.servoConfig.servoPositions(5, 0)) And (cboConfig5Servo0.Items.Count > 0)) Then
+        If ((cboConfig5Servo0.Items.Count > frmMain.servoConfig.servoPositions(5, 0)) And (cboConfig5Servo0.Items.Count > 0)) Then
             ' Preset 5 uses row 5 of servoPositions, with the same guard and fallback.
             cboConfig5Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(5, 0)
         End If
-        If ((cboConfig5Servo1.Items.Count >= frmMain.servoConfig.servoPositions(5, 1)) And (cboConfig5Servo1.Items.Count > 0)) Then
+        If ((cboConfig5Servo1.Items.Count > frmMain.servoConfig.servoPositions(5, 1)) And (cboConfig5Servo1.Items.Count > 0)) Then
             cboConfig5Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(5, 1)
         End If
-        If ((cboConfig5Servo2.Items.Count >= frmMain.servoConfig.servoPositions(5, 2)) And (cboConfig5Servo2.Items.Count > 0)) Then
+        If ((cboConfig5Servo2.Items.Count > frmMain.servoConfig.servoPositions(5, 2)) And (cboConfig5Servo2.Items.Count > 0)) Then
             cboConfig5Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(5, 2)
         End If
-        If ((cboConfig5Servo3.Items.Count >= frmMain.servoConfig.servoPositions(5, 3)) And (cboConfig5Servo3.Items.Count > 0)) Then
+        If ((cboConfig5Servo3.Items.Count > frmMain.servoConfig.servoPositions(5, 3)) And (cboConfig5Servo3.Items.Count > 0)) Then
             cboConfig5Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(5, 3)
         End If
-        If ((cboConfig5Servo4.Items.Count >= frmMain.servoConfig.servoPositions(5, 4)) And (cboConfig5Servo4.Items.Count > 0)) Then
+        If ((cboConfig5Servo4.Items.Count > frmMain.servoConfig.servoPositions(5, 4)) And (cboConfig5Servo4.Items.Count > 0)) Then
             cboConfig5Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(5, 4)
         End If
-        If ((cboConfig5Servo5.Items.Count >= frmMain.servoConfig.servoPositions(5, 5)) And (cboConfig5Servo5.Items.Count > 0)) Then
+        If ((cboConfig5Servo5.Items.Count > frmMain.servoConfig.servoPositions(5, 5)) And (cboConfig5Servo5.Items.Count > 0)) Then
             cboConfig5Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(5, 5)
         End If
-        If ((cboConfig5Servo6.Items.Count >= frmMain.servoConfig.servoPositions(5, 6)) And (cboConfig5Servo6.Items.Count > 0)) Then
+        If ((cboConfig5Servo6.Items.Count > frmMain.servoConfig.servoPositions(5, 6)) And (cboConfig5Servo6.Items.Count > 0)) Then
             cboConfig5Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(5, 6)
         End If
-        If ((cboConfig5Servo7.Items.Count >= frmMain.servoConfig.servoPositions(5, 7)) And (cboConfig5Servo7.Items.Count > 0)) Then
+        If ((cboConfig5Servo7.Items.Count > frmMain.servoConfig.servoPositions(5, 7)) And (cboConfig5Servo7.Items.Count > 0)) Then
             cboConfig5Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(5, 7)
         End If
 
         ' Set the servo positions for configuration #6
-        If ((cboConfig6Servo0.Items.Count >= frmMain.servoConfig.servoPositions(6, 0)) And (cboConfig6Servo0.Items.Count > 0)) Then
+        If ((cboConfig6Servo0.Items.Count > frmMain.servoConfig.servoPositions(6, 0)) And (cboConfig6Servo0.Items.Count > 0)) Then
             ' Preset 6 uses row 6 of servoPositions, with the same guard and fallback.
             cboConfig6Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(6, 0)
         End If
-        If ((cboConfig6Servo1.Items.Count >= frmMain.servoConfig.servoPositions(6, 1)) And (cboConfig6Servo1.Items.Count > 0)) Then
+        If ((cboConfig6Servo1.Items.Count > frmMain.servoConfig.servoPositions(6, 1)) And (cboConfig6Servo1.Items.Count > 0)) Then
             cboConfig6Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(6, 1)
         End If
-        If ((cboConfig6Servo2.Items.Count >= frmMain.servoConfig.servoPositions(6, 2)) And (cboConfig6Servo2.Items.Count > 0)) Then
+        If ((cboConfig6Servo2.Items.Count > frmMain.servoConfig.servoPositions(6, 2)) And (cboConfig6Servo2.Items.Count > 0)) Then
             cboConfig6Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(6, 2)
         End If
-        If ((cboConfig6Servo3.Items.Count >= frmMain.servoConfig.servoPositions(6, 3)) And (cboConfig6Servo3.Items.Count > 0)) Then
+        If ((cboConfig6Servo3.Items.Count > frmMain.servoConfig.servoPositions(6, 3)) And (cboConfig6Servo3.Items.Count > 0)) Then
             cboConfig6Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(6, 3)
         End If
-        If ((cboConfig6Servo4.Items.Count >= frmMain.servoConfig.servoPositions(6, 4)) And (cboConfig6Servo4.Items.Count > 0)) Then
+        If ((cboConfig6Servo4.Items.Count > frmMain.servoConfig.servoPositions(6, 4)) And (cboConfig6Servo4.Items.Count > 0)) Then
             cboConfig6Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(6, 4)
         End If
-        If ((cboConfig6Servo5.Items.Count >= frmMain.servoConfig.servoPositions(6, 5)) And (cboConfig6Servo5.Items.Count > 0)) Then
+        If ((cboConfig6Servo5.Items.Count > frmMain.servoConfig.servoPositions(6, 5)) And (cboConfig6Servo5.Items.Count > 0)) Then
             cboConfig6Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(6, 5)
         End If
-        If ((cboConfig6Servo6.Items.Count >= frmMain.servoConfig.servoPositions(6, 6)) And (cboConfig6Servo6.Items.Count > 0)) Then
+        If ((cboConfig6Servo6.Items.Count > frmMain.servoConfig.servoPositions(6, 6)) And (cboConfig6Servo6.Items.Count > 0)) Then
             cboConfig6Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(6, 6)
         End If
-        If ((cboConfig6Servo7.Items.Count >= frmMain.servoConfig.servoPositions(6, 7)) And (cboConfig6Servo7.Items.Count > 0)) Then
+        If ((cboConfig6Servo7.Items.Count > frmMain.servoConfig.servoPositions(6, 7)) And (cboConfig6Servo7.Items.Count > 0)) Then
             cboConfig6Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(6, 7)
         End If
 
         ' Set the servo positions for configuration #7
-        If ((cboConfig7Servo0.Items.Count >= frmMain.servoConfig.servoPositions(7, 0)) And (cboConfig7Servo0.Items.Count > 0)) Then
+        If ((cboConfig7Servo0.Items.Count > frmMain.servoConfig.servoPositions(7, 0)) And (cboConfig7Servo0.Items.Count > 0)) Then
             ' Preset 7 uses row 7 of servoPositions. servoPositions must reach index 7 in both
             ' dimensions for these lines to run.
             cboConfig7Servo0.SelectedIndex = frmMain.servoConfig.servoPositions(7, 0)
         End If
-        If ((cboConfig7Servo1.Items.Count >= frmMain.servoConfig.servoPositions(7, 1)) And (cboConfig7Servo1.Items.Count > 0)) Then
+        If ((cboConfig7Servo1.Items.Count > frmMain.servoConfig.servoPositions(7, 1)) And (cboConfig7Servo1.Items.Count > 0)) Then
             cboConfig7Servo1.SelectedIndex = frmMain.servoConfig.servoPositions(7, 1)
         End If
-        If ((cboConfig7Servo2.Items.Count >= frmMain.servoConfig.servoPositions(7, 2)) And (cboConfig7Servo2.Items.Count > 0)) Then
+        If ((cboConfig7Servo2.Items.Count > frmMain.servoConfig.servoPositions(7, 2)) And (cboConfig7Servo2.Items.Count > 0)) Then
             cboConfig7Servo2.SelectedIndex = frmMain.servoConfig.servoPositions(7, 2)
         End If
-        If ((cboConfig7Servo3.Items.Count >= frmMain.servoConfig.servoPositions(7, 3)) And (cboConfig7Servo3.Items.Count > 0)) Then
+        If ((cboConfig7Servo3.Items.Count > frmMain.servoConfig.servoPositions(7, 3)) And (cboConfig7Servo3.Items.Count > 0)) Then
             cboConfig7Servo3.SelectedIndex = frmMain.servoConfig.servoPositions(7, 3)
         End If
-        If ((cboConfig7Servo4.Items.Count >= frmMain.servoConfig.servoPositions(7, 4)) And (cboConfig7Servo4.Items.Count > 0)) Then
+        If ((cboConfig7Servo4.Items.Count > frmMain.servoConfig.servoPositions(7, 4)) And (cboConfig7Servo4.Items.Count > 0)) Then
             cboConfig7Servo4.SelectedIndex = frmMain.servoConfig.servoPositions(7, 4)
         End If
-        If ((cboConfig7Servo5.Items.Count >= frmMain.servoConfig.servoPositions(7, 5)) And (cboConfig7Servo5.Items.Count > 0)) Then
+        If ((cboConfig7Servo5.Items.Count > frmMain.servoConfig.servoPositions(7, 5)) And (cboConfig7Servo5.Items.Count > 0)) Then
             cboConfig7Servo5.SelectedIndex = frmMain.servoConfig.servoPositions(7, 5)
         End If
-        If ((cboConfig7Servo6.Items.Count >= frmMain.servoConfig.servoPositions(7, 6)) And (cboConfig7Servo6.Items.Count > 0)) Then
+        If ((cboConfig7Servo6.Items.Count > frmMain.servoConfig.servoPositions(7, 6)) And (cboConfig7Servo6.Items.Count > 0)) Then
             cboConfig7Servo6.SelectedIndex = frmMain.servoConfig.servoPositions(7, 6)
         End If
-        If ((cboConfig7Servo7.Items.Count >= frmMain.servoConfig.servoPositions(7, 7)) And (cboConfig7Servo7.Items.Count > 0)) Then
+        If ((cboConfig7Servo7.Items.Count > frmMain.servoConfig.servoPositions(7, 7)) And (cboConfig7Servo7.Items.Count > 0)) Then
             cboConfig7Servo7.SelectedIndex = frmMain.servoConfig.servoPositions(7, 7)
         End If
 
