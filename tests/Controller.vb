@@ -9,6 +9,8 @@ Imports System.Reflection
 Public Module Controller
     Public ReadOnly Example As String() = {"Sn 0 Filter", "Se 0 0 Open", "Se 0 1 Closed", "Se 0 2 Half",
                                            "Sn 1 Shutter", "Se 1 0 Blocked", "Se 1 1 Passing", "Sn 2 Lamp"}
+    ''' <summary>Where the program keeps its configurations, relative to the working folder.</summary>
+    Public Const ConfigurationsFile As String = "C:\ProgramData\Garvodor Fluorescence Microscopy\Prairie View\DRAVIRIO Controller\Servo Configurations.xml"
     Private logFile As String
 
     Public Sub Attach(ByVal ParamArray state As String())
@@ -19,15 +21,19 @@ Public Module Controller
         logFile = Path.Combine(folder, "log")
         Environment.SetEnvironmentVariable("DRAVIRIO_STATE", Path.Combine(folder, "state"))
         Environment.SetEnvironmentVariable("DRAVIRIO_LOG", logFile)
-        ' Each start of the program begins with these.
-        QuateVia.frmMain.servoNames = {"Servo 0", "Servo 1", "Servo 2", "Servo 3", "Servo 4", "Servo 5", "Servo 6", "Servo 7"}
-        QuateVia.frmMain.servoPositionNames = New String(7, 7) {}
-        QuateVia.frmMain.servoPositionNumber = New Integer(7) {}
+        NewProcess()
     End Sub
 
     Public Sub Detach()
         Attach()
         Environment.SetEnvironmentVariable("DRAVIRIO_STATE", Nothing)
+    End Sub
+
+    ''' <summary>Each start of the program begins with these.</summary>
+    Public Sub NewProcess()
+        QuateVia.frmMain.servoNames = {"Servo 0", "Servo 1", "Servo 2", "Servo 3", "Servo 4", "Servo 5", "Servo 6", "Servo 7"}
+        QuateVia.frmMain.servoPositionNames = New String(7, 7) {}
+        QuateVia.frmMain.servoPositionNumber = New Integer(7) {}
     End Sub
 
     ''' <summary>The commands the program sent since the last call.</summary>
@@ -38,11 +44,35 @@ Public Module Controller
         Return lines
     End Function
 
+    Public Sub WriteConfigurations(ByVal ParamArray rows As String())
+        File.WriteAllText(ConfigurationsFile, "<DRAVIRIOController><ServoConfigurations>" &
+                          String.Concat(rows.Select(Function(row) "<ServoConfig " & row & " />")) &
+                          "</ServoConfigurations></DRAVIRIOController>")
+    End Sub
+
     Public Function OpenMainWindow() As QuateVia.frmMain
         Dim frm As New QuateVia.frmMain
         frm.Show()
         Return frm
     End Function
+
+    ''' <summary>Opens the configurations dialog from the main window's menu and lets use work it.</summary>
+    Public Sub EditConfigurations(ByVal frm As QuateVia.frmMain, ByVal use As Action(Of QuateVia.frmServoConfigurations))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.OfType(Of QuateVia.frmServoConfigurations)().FirstOrDefault()
+                                   If dialog IsNot Nothing AndAlso dialog.Visible Then
+                                       timer.Stop()
+                                       use(dialog)
+                                   End If
+                               End Sub
+        timer.Start()
+        Try
+            frm.mnuToolsServoConfiguration.PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
 
     ''' <summary>
     ''' Runs action while closing every message box that opens, and returns their texts.
