@@ -26,13 +26,13 @@ Public Class clsCmdLineInterfaceController
         MessageToOperator
         ServoPosition
         ServoConfiguration
-        ServoMotorPosition
+        ServoMotor
     End Enum
 
     Private Enum CommandTypeAbbr
         Parameter
         NoOp
-        Ignore
+        x
         h
         nw
         s
@@ -64,7 +64,10 @@ Public Class clsCmdLineInterfaceController
         ' Commandline handling is done in another thread so that another command
         '  line request is not held up waiting for, say, a MsgBox response or something like that
         Dim lambda As New ProcessCommandLineArgumentsDelegate(AddressOf ProcessCommandLineArguments)
-        lambda.BeginInvoke(Split(Data.Substring(0, Data.Length - 2), Chr(1)), "UI:commandLine", Sender, Nothing, Nothing)
+        ' Lines sent close together, such as the options and "-x" with -nw, can arrive in one read.
+        For Each line As String In Split(Data.Substring(0, Data.Length - 2), ControlChars.CrLf)
+            lambda.BeginInvoke(Split(line, Chr(1)), "UI:commandLine", Sender, Nothing, Nothing)
+        Next
     End Sub
 
     Public Shared Function QueueCommandLineArguments(ByVal args() As String) As Boolean
@@ -209,7 +212,7 @@ Public Class clsCmdLineInterfaceController
                     configuration = GetParameter(args, iIndex)
                     clsFrmComm.FrmMain.updateServoConfiguration(configuration)
 
-                Case CommandType.ServoMotorPosition
+                Case CommandType.ServoMotor
                     Dim servoNumber As Integer
                     Dim motorPosition As Double
                     servoNumber = CInt(GetParameter(args, iIndex))
@@ -218,6 +221,8 @@ Public Class clsCmdLineInterfaceController
             End Select
 
         Next
+        ' A forwarded line is answered once it has been carried out.
+        If Sender IsNot Nothing Then Sender.SendData("DONE" & ControlChars.CrLf)
 
     End Sub
 
