@@ -87,8 +87,8 @@ Public Class TCPIPClient
     Private m_sName As String = ""
     ''' <summary>
     ''' Runs on the thread-pool thread that completes the read, not the UI thread. Once m_Connected
-    ''' is False, the read is ended and no new one is started. Any exception also ends the read loop
-    ''' without notice.
+    ''' is False, the read is ended and no new one is started; so is a read of no bytes, which means the
+    ''' other end has closed. Any exception also ends the read loop without notice.
     ''' </summary>
     Private Sub StreamReceiver(ByVal ar As IAsyncResult)
         Try
@@ -117,7 +117,7 @@ Public Class TCPIPClient
                 RaiseEvent LineReceived(Me, sData)
             End If
 
-            If m_Connected = True AndAlso m_oClient.Connected Then
+            If iRead > 0 AndAlso m_Connected = True AndAlso m_oClient.Connected Then
                 SyncLock m_oClient.GetStream
                     m_oClient.GetStream.BeginRead(m_bReadBuffer, 0, READ_BUFFERSIZE, _
                                                          AddressOf StreamReceiver, Nothing)
