@@ -589,7 +589,7 @@ Public Class frmMain
     Public Sub updateServoConfiguration(ByVal config As String)
         If blnReady Then
             For i As Integer = 1 To numServoConfigurations
-                If config.ToUpper = servoConfig.configurationNames(i - 1).ToUpper Then
+                If config.ToUpper = UCase(servoConfig.configurationNames(i - 1)) Then
                     cboServoConfigurations.SelectedIndex = i
                 End If
             Next i
