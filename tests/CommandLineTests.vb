@@ -1,0 +1,105 @@
+Imports System.Net.Sockets
+Imports System.Threading
+Imports QuateVia
+
+Public Class CommandLineTests
+    ''' <summary>Waits up to five seconds for the controller to be sent the commands.</summary>
+    Private Sub AssertSentSoon(ByVal ParamArray commands As String())
+        Dim sent As New List(Of String)
+        For i As Integer = 1 To 50
+            sent.AddRange(Controller.Sent())
+            If commands.All(AddressOf sent.Contains) Then Return
+            Thread.Sleep(100)
+        Next
+        Assert.Subset(New HashSet(Of String)(sent), New HashSet(Of String)(commands))
+    End Sub
+
+    Private Sub Process(ByVal ParamArray args As String())
+        clsCmdLineInterfaceController.ProcessCommandLineArguments(args, "UI:commandLine")
+    End Sub
+
+    <Fact>
+    Public Sub QueuedOptions_AreCarriedOutOnceTheWindowHasLoaded()
+        Controller.Attach(Controller.Example)
+        Assert.True(clsCmdLineInterfaceController.QueueCommandLineArguments({"-sp", "0", "1"}))
+        Dim frm As frmMain = Controller.OpenMainWindow()
+        Try
+            AssertSentSoon("Sb 0 1")
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ForwardedOptions_AreCarriedOutAndAnswered_AndCloseStopsListening()
+        Controller.Attach(Controller.Example)
+        clsCmdLineInterfaceController.ListenForCommandLineArguments()
+        Dim frm As frmMain = Controller.OpenMainWindow()
+        Try
+            Controller.Sent()
+            For Each args As String() In {New String() {"-sp", "1", "1"}, New String() {"-nw", "-sp", "0", "2"}}
+                Dim forward As New Thread(Sub() clsCmdLineInterfaceController.SendCommandLineArguments(args))
+                forward.IsBackground = True
+                forward.Start()
+                Assert.True(forward.Join(10000), "the forwarding copy got no DONE")
+            Next
+            AssertSentSoon("Sb 1 1", "Sb 0 2")
+            ' The connections have closed; the running copy does not keep reading them.
+            Dim cpu As TimeSpan = Diagnostics.Process.GetCurrentProcess().TotalProcessorTime
+            Thread.Sleep(1500)
+            Assert.True((Diagnostics.Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalSeconds < 0.75)
+        Finally
+            Assert.Empty(Controller.MessagesWhile(AddressOf frm.Close))
+        End Try
+        Assert.Throws(Of SocketException)(Sub() Call New TcpClient("127.0.0.1", 1250).Close())
+    End Sub
+
+    <Fact>
+    Public Sub Options_LongFormsNumbersAndUnexpectedWords()
+        Controller.Attach(Controller.Example)
+        Dim frm As frmMain = Controller.OpenMainWindow()
+        Try
+            Controller.Sent()
+            Process("-ServoPosition", "0", "2")
+            ' -1 is a number, so a parameter; the duty cycle is held at the minimum.
+            Process("-s", "-ServoMotor", "2", "-1")
+            Assert.Equal({"Sb 0 2", "Sr 2 0.000"}, Controller.Sent())
+            Dim messages As List(Of String) = Controller.MessagesWhile(Sub()
+                                                                           Process("-coarse", "-bogus", "-mto", "Check the lamp")
+                                                                           Process("-s", "-bogus")
+                                                                       End Sub)
+            Assert.Equal({"Unexpected parameter, ""-coarse"", found when a command was expected.",
+                          "Unexpected command, ""-bogus"", is not recognized.",
+                          "Check the lamp"}, messages)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfigurationOption_WithoutAConfigurationsFile_LetsTheNextOptionsRun()
+        Controller.Attach(Controller.Example)
+        Dim frm As frmMain = Controller.OpenMainWindow()
+        Try
+            Controller.Sent()
+            Process("-sc", "Bright", "-sp", "0", "1")
+            Assert.Equal({"Sb 0 1"}, Controller.Sent())
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfigurationOption_AppliesTheNamedConfiguration()
+        Controller.Attach(Controller.Example)
+        Controller.WriteConfigurations("label=""Bright"" servo0=""2"" servo1=""1"" servo2=""-1"" servo3=""-1"" servo4=""-1"" servo5=""-1"" servo6=""-1"" servo7=""-1""")
+        Dim frm As frmMain = Controller.OpenMainWindow()
+        Try
+            Controller.Sent()
+            Process("-ServoConfiguration", "bright")
+            Assert.Equal({"Sb 0 2", "Sb 1 1"}, Controller.Sent())
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+End Class
