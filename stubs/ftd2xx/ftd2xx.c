@@ -10,7 +10,7 @@
 #include <string.h>
 
 typedef uint32_t FT_STATUS;
-enum { FT_OK, FT_INVALID_HANDLE, FT_DEVICE_NOT_FOUND, FT_DEVICE_NOT_OPENED, FT_IO_ERROR };
+enum { FT_OK, FT_INVALID_HANDLE, FT_DEVICE_NOT_FOUND };
 #define FT_PURGE_RX 1
 #define FT_PURGE_TX 2
 #define SERVOS 8
