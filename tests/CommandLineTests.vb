@@ -22,12 +22,10 @@ Public Class CommandLineTests
     Public Sub QueuedOptions_AreCarriedOutOnceTheWindowHasLoaded()
         Controller.Attach(Controller.Example)
         Assert.True(clsCmdLineInterfaceController.QueueCommandLineArguments({"-sp", "0", "1"}))
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            AssertSentSoon("Sb 0 1")
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                AssertSentSoon("Sb 0 1")
+            End Sub)
     End Sub
 
     <Fact>
@@ -57,49 +55,43 @@ Public Class CommandLineTests
     <Fact>
     Public Sub Options_LongFormsNumbersAndUnexpectedWords()
         Controller.Attach(Controller.Example)
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.Sent()
-            Process("-ServoPosition", "0", "2")
-            ' -1 is a number, so a parameter; the duty cycle is held at the minimum.
-            Process("-s", "-ServoMotor", "2", "-1")
-            Assert.Equal({"Sb 0 2", "Sr 2 0.000"}, Controller.Sent())
-            Dim messages As List(Of String) = Controller.MessagesWhile(Sub()
-                                                                           Process("-coarse", "-bogus", "-mto", "Check the lamp")
-                                                                           Process("-s", "-bogus")
-                                                                       End Sub)
-            Assert.Equal({"Unexpected parameter, ""-coarse"", found when a command was expected.",
-                          "Unexpected command, ""-bogus"", is not recognized.",
-                          "Check the lamp"}, messages)
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.Sent()
+                Process("-ServoPosition", "0", "2")
+                ' -1 is a number, so a parameter; the duty cycle is held at the minimum.
+                Process("-s", "-ServoMotor", "2", "-1")
+                Assert.Equal({"Sb 0 2", "Sr 2 0.000"}, Controller.Sent())
+                Dim messages As List(Of String) = Controller.MessagesWhile(Sub()
+                                                                               Process("-coarse", "-bogus", "-mto", "Check the lamp")
+                                                                               Process("-s", "-bogus")
+                                                                           End Sub)
+                Assert.Equal({"Unexpected parameter, ""-coarse"", found when a command was expected.",
+                              "Unexpected command, ""-bogus"", is not recognized.",
+                              "Check the lamp"}, messages)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub ConfigurationOption_WithoutAConfigurationsFile_LetsTheNextOptionsRun()
         Controller.Attach(Controller.Example)
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.Sent()
-            Process("-sc", "Bright", "-sp", "0", "1")
-            Assert.Equal({"Sb 0 1"}, Controller.Sent())
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.Sent()
+                Process("-sc", "Bright", "-sp", "0", "1")
+                Assert.Equal({"Sb 0 1"}, Controller.Sent())
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub ConfigurationOption_AppliesTheNamedConfiguration()
         Controller.Attach(Controller.Example)
         Controller.WriteConfigurations("label=""Bright"" servo0=""2"" servo1=""1"" servo2=""-1"" servo3=""-1"" servo4=""-1"" servo5=""-1"" servo6=""-1"" servo7=""-1""")
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.Sent()
-            Process("-ServoConfiguration", "bright")
-            Assert.Equal({"Sb 0 2", "Sb 1 1"}, Controller.Sent())
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.Sent()
+                Process("-ServoConfiguration", "bright")
+                Assert.Equal({"Sb 0 2", "Sb 1 1"}, Controller.Sent())
+            End Sub)
     End Sub
 End Class

@@ -41,33 +41,29 @@ Public Class ConfigurationTests
     Public Sub EditWithCancel_PutsBackWhatWasThere()
         Controller.Attach(Controller.Example)
         Controller.WriteConfigurations(Bright)
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.EditConfigurations(frm, Sub(dialog)
-                                                   Assert.Equal(2, dialog.cboConfig0Servo0.SelectedIndex)
-                                                   dialog.txtServoConfig0.Text = "Dim"
-                                                   dialog.cboConfig0Servo0.SelectedIndex = 0
-                                                   dialog.Cancel_Button.PerformClick()
-                                               End Sub)
-            Assert.Equal({"None", "Bright"}, Names(frm))
-            Assert.Equal(2, frmMain.servoConfig.servoPositions(0, 0))
-            Assert.Contains("label=""Bright"" servo0=""2""", File.ReadAllText(Controller.ConfigurationsFile))
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.EditConfigurations(frm, Sub(dialog)
+                                                       Assert.Equal(2, dialog.cboConfig0Servo0.SelectedIndex)
+                                                       dialog.txtServoConfig0.Text = "Dim"
+                                                       dialog.cboConfig0Servo0.SelectedIndex = 0
+                                                       dialog.Cancel_Button.PerformClick()
+                                                   End Sub)
+                Assert.Equal({"None", "Bright"}, Names(frm))
+                Assert.Equal(2, frmMain.servoConfig.servoPositions(0, 0))
+                Assert.Contains("label=""Bright"" servo0=""2""", File.ReadAllText(Controller.ConfigurationsFile))
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub EditWithCancel_OnAFirstStart_LeavesOnlyNone()
         Controller.Attach(Controller.Example)
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.EditConfigurations(frm, Sub(dialog) dialog.Cancel_Button.PerformClick())
-            Assert.Equal({"None"}, Names(frm))
-            Assert.Equal(0, frm.cboServoConfigurations.SelectedIndex)
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.EditConfigurations(frm, Sub(dialog) dialog.Cancel_Button.PerformClick())
+                Assert.Equal({"None"}, Names(frm))
+                Assert.Equal(0, frm.cboServoConfigurations.SelectedIndex)
+            End Sub)
     End Sub
 
     <Fact>
@@ -75,32 +71,28 @@ Public Class ConfigurationTests
         Controller.Attach(Controller.Example)
         ' Filter has three positions, so 3 is one past its last.
         Controller.WriteConfigurations(Bright.Replace("servo0=""2""", "servo0=""3"""))
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.EditConfigurations(frm, Sub(dialog)
-                                                   Assert.Equal(0, dialog.cboConfig0Servo0.SelectedIndex)
-                                                   Assert.Equal(1, dialog.cboConfig0Servo1.SelectedIndex)
-                                                   Assert.Equal("Bright", dialog.txtServoConfig0.Text)
-                                                   dialog.Cancel_Button.PerformClick()
-                                               End Sub)
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.EditConfigurations(frm, Sub(dialog)
+                                                       Assert.Equal(0, dialog.cboConfig0Servo0.SelectedIndex)
+                                                       Assert.Equal(1, dialog.cboConfig0Servo1.SelectedIndex)
+                                                       Assert.Equal("Bright", dialog.txtServoConfig0.Text)
+                                                       dialog.Cancel_Button.PerformClick()
+                                                   End Sub)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub PickingAConfiguration_MovesEachServoToItsPosition()
         Controller.Attach(Controller.Example)
         Controller.WriteConfigurations(Bright)
-        Dim frm As frmMain = Controller.OpenMainWindow()
-        Try
-            Controller.Sent()
-            frm.cboServoConfigurations.SelectedIndex = 1
-            Assert.Equal({"Sb 0 2", "Sb 1 1"}, Controller.Sent())
-            frm.cboServoConfigurations.SelectedIndex = 0
-            Assert.Empty(Controller.Sent())
-        Finally
-            frm.Close()
-        End Try
+        Controller.WithMainWindow(
+            Sub(frm)
+                Controller.Sent()
+                frm.cboServoConfigurations.SelectedIndex = 1
+                Assert.Equal({"Sb 0 2", "Sb 1 1"}, Controller.Sent())
+                frm.cboServoConfigurations.SelectedIndex = 0
+                Assert.Empty(Controller.Sent())
+            End Sub)
     End Sub
 End Class

@@ -56,6 +56,16 @@ Public Module Controller
         Return frm
     End Function
 
+    ''' <summary>Opens the main window, lets use work it, then closes it.</summary>
+    Public Sub WithMainWindow(ByVal use As Action(Of QuateVia.frmMain))
+        Dim frm As QuateVia.frmMain = OpenMainWindow()
+        Try
+            use(frm)
+        Finally
+            frm.Close()
+        End Try
+    End Sub
+
     ''' <summary>Opens the configurations dialog from the main window's menu and lets use work it.</summary>
     Public Sub EditConfigurations(ByVal frm As QuateVia.frmMain, ByVal use As Action(Of QuateVia.frmServoConfigurations))
         Dim timer As New Timer With {.Interval = 100}
