@@ -86,7 +86,7 @@ Public Class CommandLineTests
     <Fact>
     Public Sub ConfigurationOption_AppliesTheNamedConfiguration()
         Controller.Attach(Controller.Example)
-        Controller.WriteConfigurations("label=""Bright"" servo0=""2"" servo1=""1"" servo2=""-1"" servo3=""-1"" servo4=""-1"" servo5=""-1"" servo6=""-1"" servo7=""-1""")
+        Controller.WriteConfigurations(Controller.Bright)
         Controller.WithMainWindow(
             Sub(frm)
                 Controller.Sent()

@@ -1,8 +1,6 @@
 Imports QuateVia
 
 Public Class ConfigurationTests
-    Private Const Bright As String = "label=""Bright"" servo0=""2"" servo1=""1"" servo2=""-1"" servo3=""-1"" servo4=""-1"" servo5=""-1"" servo6=""-1"" servo7=""-1"""
-
     Private Function Names(ByVal frm As frmMain) As String()
         Return frm.cboServoConfigurations.Items.Cast(Of String)().ToArray()
     End Function
@@ -40,7 +38,7 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub EditWithCancel_PutsBackWhatWasThere()
         Controller.Attach(Controller.Example)
-        Controller.WriteConfigurations(Bright)
+        Controller.WriteConfigurations(Controller.Bright)
         Controller.WithMainWindow(
             Sub(frm)
                 Controller.EditConfigurations(frm, Sub(dialog)
@@ -70,7 +68,7 @@ Public Class ConfigurationTests
     Public Sub Edit_SkipsAStoredPositionPastTheList()
         Controller.Attach(Controller.Example)
         ' Filter has three positions, so 3 is one past its last.
-        Controller.WriteConfigurations(Bright.Replace("servo0=""2""", "servo0=""3"""))
+        Controller.WriteConfigurations(Controller.Bright.Replace("servo0=""2""", "servo0=""3"""))
         Controller.WithMainWindow(
             Sub(frm)
                 Controller.EditConfigurations(frm, Sub(dialog)
@@ -85,7 +83,7 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub PickingAConfiguration_MovesEachServoToItsPosition()
         Controller.Attach(Controller.Example)
-        Controller.WriteConfigurations(Bright)
+        Controller.WriteConfigurations(Controller.Bright)
         Controller.WithMainWindow(
             Sub(frm)
                 Controller.Sent()

@@ -11,6 +11,8 @@ Public Module Controller
                                            "Sn 1 Shutter", "Se 1 0 Blocked", "Se 1 1 Passing", "Sn 2 Lamp"}
     ''' <summary>Where the program keeps its configurations, relative to the working folder.</summary>
     Public Const ConfigurationsFile As String = "C:\ProgramData\Garvodor Fluorescence Microscopy\Prairie View\DRAVIRIO Controller\Servo Configurations.xml"
+    ''' <summary>A stored configuration: Filter at Half, Shutter at Passing.</summary>
+    Public Const Bright As String = "label=""Bright"" servo0=""2"" servo1=""1"" servo2=""-1"" servo3=""-1"" servo4=""-1"" servo5=""-1"" servo6=""-1"" servo7=""-1"""
     Private logFile As String
 
     Public Sub Attach(ByVal ParamArray state As String())
