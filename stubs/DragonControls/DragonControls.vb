@@ -14,14 +14,7 @@ Public Class dragonCB
         DropDownStyle = ComboBoxStyle.DropDownList
     End Sub
 
-    Public Property ListItems As String()
-        Get
-            Dim list(Items.Count - 1) As String
-            For i As Integer = 0 To Items.Count - 1
-                list(i) = Items(i).ToString()
-            Next
-            Return list
-        End Get
+    Public WriteOnly Property ListItems As String()
         Set(ByVal value As String())
             Items.Clear()
             Items.AddRange(value)

@@ -59,7 +59,7 @@ static void reply_number(double value)
 
 static void copy_name(char *to, const char *from)
 {
-    snprintf(to, NAME_LEN, "%s", from ? from : "");
+    snprintf(to, NAME_LEN, "%s", from);
 }
 
 /* Skips count space-separated words and returns what follows, or "" when there is nothing. */
@@ -119,14 +119,12 @@ static void run(const char *command)
         sv->duty = sv->position_duty[p];
         reply_number(sv->duty);
     } else if (strcmp(code, "Si") == 0) {
-        char text[16];
+        char text[POSITIONS * 16] = "";
         if (sscanf(command + 2, "%d %d %lf", &s, &p, &value) == 3)
             sv->position_duty[p] = value;
-        for (int i = 0; i < POSITIONS; i++) {
-            snprintf(text, sizeof text, i ? " %.3f" : "%.3f", sv->position_duty[i]);
-            queue(text);
-        }
-        queue("\r\n>");
+        for (int i = 0; i < POSITIONS; i++)
+            snprintf(text + strlen(text), 16, i ? " %.3f" : "%.3f", sv->position_duty[i]);
+        reply_text(text);
     } else {
         reply_text("?");
     }
