@@ -205,19 +205,19 @@ Public Class clsCmdLineInterfaceController
                     Dim position As Integer
                     servoNumber = CInt(GetParameter(args, iIndex))
                     position = CInt(GetParameter(args, iIndex))
-                    clsFrmComm.FrmMain.updateServo(servoNumber, position)
+                    clsFrmComm.FrmMain.Invoke(New Action(Of Integer, Integer)(AddressOf clsFrmComm.FrmMain.updateServo), servoNumber, position)
 
                 Case CommandType.ServoConfiguration
                     Dim configuration As String
                     configuration = GetParameter(args, iIndex)
-                    clsFrmComm.FrmMain.updateServoConfiguration(configuration)
+                    clsFrmComm.FrmMain.Invoke(New Action(Of String)(AddressOf clsFrmComm.FrmMain.updateServoConfiguration), configuration)
 
                 Case CommandType.ServoMotor
                     Dim servoNumber As Integer
                     Dim motorPosition As Double
                     servoNumber = CInt(GetParameter(args, iIndex))
                     motorPosition = CDbl(GetParameter(args, iIndex))
-                    clsFrmComm.FrmMain.updateServoMotorPosition(servoNumber, motorPosition)
+                    clsFrmComm.FrmMain.Invoke(New Action(Of Integer, Double)(AddressOf clsFrmComm.FrmMain.updateServoMotorPosition), servoNumber, motorPosition)
             End Select
 
         Next

@@ -6,11 +6,10 @@ Public Class CommandLineTests
     ''' <summary>Waits up to five seconds for the controller to be sent the commands.</summary>
     Private Sub AssertSentSoon(ByVal ParamArray commands As String())
         Dim sent As New List(Of String)
-        For i As Integer = 1 To 50
-            sent.AddRange(Controller.Sent())
-            If commands.All(AddressOf sent.Contains) Then Return
-            Thread.Sleep(100)
-        Next
+        Controller.PumpUntil(Function()
+                                 sent.AddRange(Controller.Sent())
+                                 Return commands.All(AddressOf sent.Contains)
+                             End Function, 5000)
         Assert.Subset(New HashSet(Of String)(sent), New HashSet(Of String)(commands))
     End Sub
 
@@ -35,13 +34,18 @@ Public Class CommandLineTests
         Dim frm As frmMain = Controller.OpenMainWindow()
         Try
             Controller.Sent()
-            For Each args As String() In {New String() {"-sp", "1", "1"}, New String() {"-nw", "-sp", "0", "2"}}
+            Dim movedOffTheWindowsThread As Boolean = False
+            AddHandler frm.hsbServo2.ValueChanged, Sub() movedOffTheWindowsThread = movedOffTheWindowsThread OrElse frm.InvokeRequired
+            For Each args As String() In {New String() {"-sp", "1", "1", "-sm", "2", "0.125"}, New String() {"-nw", "-sp", "0", "2"}}
                 Dim forward As New Thread(Sub() clsCmdLineInterfaceController.SendCommandLineArguments(args))
                 forward.IsBackground = True
                 forward.Start()
-                Assert.True(forward.Join(10000), "the forwarding copy got no DONE")
+                Assert.True(Controller.PumpUntil(Function() Not forward.IsAlive, 10000), "the forwarding copy got no DONE")
             Next
-            AssertSentSoon("Sb 1 1", "Sb 0 2")
+            AssertSentSoon("Sb 1 1", "Sr 2 0.125", "Sb 0 2")
+            ' The window's controls are changed on its own thread; Mono's X11 driver freezes otherwise.
+            Assert.False(movedOffTheWindowsThread)
+            Assert.Equal("0.125", frm.txtServo2.Text)
             ' The connections have closed; the running copy does not keep reading them.
             Dim cpu As TimeSpan = Diagnostics.Process.GetCurrentProcess().TotalProcessorTime
             Thread.Sleep(1500)

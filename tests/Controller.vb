@@ -68,6 +68,20 @@ Public Module Controller
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Keeps the window's messages flowing, as the program's message loop does, until done or for up
+    ''' to ms milliseconds; the program's options are carried out on the window's thread.
+    ''' </summary>
+    Public Function PumpUntil(ByVal done As Func(Of Boolean), ByVal ms As Integer) As Boolean
+        Dim clock As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        Do Until done()
+            If clock.ElapsedMilliseconds > ms Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
     ''' <summary>Opens the configurations dialog from the main window's menu and lets use work it.</summary>
     Public Sub EditConfigurations(ByVal frm As QuateVia.frmMain, ByVal use As Action(Of QuateVia.frmServoConfigurations))
         Dim timer As New Timer With {.Interval = 100}
