@@ -27,9 +27,9 @@ Public Class TCPIPClient
             Me.Type = Type
 
             AddHandler LineReceived, eventhandler
+            m_Connected = m_oClient.Connected
             m_oClient.GetStream.BeginRead(m_bReadBuffer, 0, READ_BUFFERSIZE, _
                                           AddressOf StreamReceiver, Nothing)
-            m_Connected = m_oClient.Connected
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
         End Try
