@@ -87,8 +87,8 @@ Public Class TCPIPClient
     Private m_sName As String = ""
     ''' <summary>
     ''' Runs on the thread-pool thread that completes the read, not the UI thread. Once m_Connected
-    ''' is False, the read is ended and no new one is started; so is a read of no bytes, which means the
-    ''' other end has closed. Any exception also ends the read loop without notice.
+    ''' is False, the read is ended and no new one is started; a read of no bytes, which means the
+    ''' other end has closed, closes this end too. Any exception also ends the read loop without notice.
     ''' </summary>
     Private Sub StreamReceiver(ByVal ar As IAsyncResult)
         Try
@@ -115,6 +115,8 @@ Public Class TCPIPClient
                 ' Data is whatever one read returned, up to 255 bytes, so one line can arrive
                 ' split across events or several lines can arrive together.
                 RaiseEvent LineReceived(Me, sData)
+            Else
+                Close()
             End If
 
             If iRead > 0 AndAlso m_Connected = True AndAlso m_oClient.Connected Then

@@ -50,6 +50,12 @@ Public Class CommandLineTests
             Dim cpu As TimeSpan = Diagnostics.Process.GetCurrentProcess().TotalProcessorTime
             Thread.Sleep(1500)
             Assert.True((Diagnostics.Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalSeconds < 0.75)
+            ' A connection the other end closes is closed here too.
+            Using peer As New TcpClient("127.0.0.1", 1250)
+                peer.Client.Shutdown(SocketShutdown.Send)
+                peer.ReceiveTimeout = 5000
+                Assert.Equal(0, peer.GetStream().Read(New Byte(0) {}, 0, 1))
+            End Using
         Finally
             Assert.Empty(Controller.MessagesWhile(AddressOf frm.Close))
         End Try
