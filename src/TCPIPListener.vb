@@ -86,6 +86,9 @@ Public Class TCPIPListener
                 End Try
                 Threading.Thread.Sleep(200)
             End While
+        Catch ex As System.Net.Sockets.SocketException
+            ' The port could not be opened, for example because another program holds it.
+            MsgBox(ex.Message & ControlChars.NewLine & ex.StackTrace)
         Catch ex As Exception
         End Try
     End Sub

@@ -63,6 +63,23 @@ Public Class CommandLineTests
     End Sub
 
     <Fact>
+    Public Sub Listening_OnAPortAnotherProgramHolds_SaysSo()
+        Dim other As New TcpListener(Net.IPAddress.Any, 1250)
+        other.Start()
+        Try
+            Dim messages As List(Of String) = Controller.MessagesWhile(
+                Sub()
+                    clsCmdLineInterfaceController.ListenForCommandLineArguments()
+                    Controller.PumpUntil(Function() False, 2000)
+                End Sub)
+            clsCmdLineInterfaceController.StopListeningForCommandLineArguments()
+            Assert.Single(messages)
+        Finally
+            other.Stop()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Options_LongFormsNumbersAndUnexpectedWords()
         Controller.Attach(Controller.Example)
         Controller.WithMainWindow(
