@@ -167,6 +167,7 @@ Public Class clsCmdLineInterfaceController
 
         m_Running = True
 
+        Try
         For iIndex = 0 To args.Count - 1
 
             Dim argString As String = args(iIndex)
@@ -221,6 +222,9 @@ Public Class clsCmdLineInterfaceController
             End Select
 
         Next
+        Finally
+            m_Running = False
+        End Try
         ' A forwarded line is answered once it has been carried out.
         If Sender IsNot Nothing Then Sender.SendData("DONE" & ControlChars.CrLf)
 

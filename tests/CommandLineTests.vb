@@ -96,6 +96,9 @@ Public Class CommandLineTests
                 Assert.Equal({"Unexpected parameter, ""-coarse"", found when a command was expected.",
                               "Unexpected command, ""-bogus"", is not recognized.",
                               "Check the lamp"}, messages)
+                ' A batch has ended once carried out, even one that fails part way.
+                Record.Exception(Sub() Process("-sp"))
+                Assert.False(clsCmdLineInterfaceController.Running)
             End Sub)
     End Sub
 
