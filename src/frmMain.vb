@@ -583,13 +583,13 @@ Public Class frmMain
 
     ''' <summary>
     ''' Selects the configuration whose name matches config, ignoring case; combo index i holds
-    ''' configuration i - 1. If several names match, the last one wins. Calls before load completes
-    ''' are ignored.
+    ''' configuration i - 1, and names after the list's end are not matched. If several names match,
+    ''' the last one wins. Calls before load completes are ignored.
     ''' </summary>
     Public Sub updateServoConfiguration(ByVal config As String)
         If blnReady Then
             For i As Integer = 1 To numServoConfigurations
-                If config.ToUpper = UCase(servoConfig.configurationNames(i - 1)) Then
+                If i < cboServoConfigurations.Items.Count AndAlso config.ToUpper = UCase(servoConfig.configurationNames(i - 1)) Then
                     cboServoConfigurations.SelectedIndex = i
                 End If
             Next i
@@ -804,7 +804,8 @@ Public Class frmMain
 
     ''' <summary>
     ''' The file is written after the dialog closes, whatever the dialog did; then the list is
-    ''' rebuilt from the shared names and the previous index restored.
+    ''' rebuilt from the shared names and the previous index restored, or "None" when the list no
+    ''' longer reaches it.
     ''' </summary>
     Private Sub mnuToolsServoConfiguration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuToolsServoConfiguration.Click
         Dim servoConfigIndex As Integer
@@ -824,7 +825,7 @@ Public Class frmMain
                 End If
             End If
         Next i
-        cboServoConfigurations.SelectedIndex = servoConfigIndex
+        cboServoConfigurations.SelectedIndex = If(servoConfigIndex < cboServoConfigurations.Items.Count, servoConfigIndex, 0)
     End Sub
 
     ''' <summary>

@@ -116,12 +116,15 @@ Public Class CommandLineTests
     <Fact>
     Public Sub ConfigurationOption_AppliesTheNamedConfiguration()
         Controller.Attach(Controller.Example)
-        Controller.WriteConfigurations(Controller.Bright)
+        ' Dark follows an unnamed configuration, so the list ends before it.
+        Controller.WriteConfigurations(Controller.Bright, Controller.Bright.Replace("Bright", ""), Controller.Bright.Replace("Bright", "Dark"))
         Controller.WithMainWindow(
             Sub(frm)
                 Controller.Sent()
                 Process("-ServoConfiguration", "bright")
                 Assert.Equal({"Sb 0 2", "Sb 1 1"}, Controller.Sent())
+                Process("-sc", "Dark", "-sp", "0", "1")
+                Assert.Equal({"Sb 0 1"}, Controller.Sent())
             End Sub)
     End Sub
 End Class

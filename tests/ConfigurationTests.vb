@@ -54,6 +54,22 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
+    Public Sub EditWithOK_BlankingThePickedConfiguration_PicksNone()
+        Controller.Attach(Controller.Example)
+        Controller.WriteConfigurations(Controller.Bright)
+        Controller.WithMainWindow(
+            Sub(frm)
+                frm.cboServoConfigurations.SelectedIndex = 1
+                Controller.EditConfigurations(frm, Sub(dialog)
+                                                       dialog.txtServoConfig0.Text = ""
+                                                       dialog.OK_Button.PerformClick()
+                                                   End Sub)
+                Assert.Equal({"None"}, Names(frm))
+                Assert.Equal(0, frm.cboServoConfigurations.SelectedIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditWithCancel_OnAFirstStart_LeavesOnlyNone()
         Controller.Attach(Controller.Example)
         Controller.WithMainWindow(
