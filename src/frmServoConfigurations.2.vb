@@ -25,7 +25,7 @@ Partial Public Class frmServoConfigurations
         ' later edits would show up in the backup too.
         For configIndex = 0 To frmMain.numServoConfigurations - 1
             servoConfigBackup.configurationNames(configIndex) = frmMain.servoConfig.configurationNames(configIndex)
-            For servoIndex = 0 To frmMain.numServoPositions - 1
+            For servoIndex = 0 To frmMain.numServos - 1
                 servoConfigBackup.servoPositions(configIndex, servoIndex) = frmMain.servoConfig.servoPositions(configIndex, servoIndex)
             Next
         Next

@@ -22,7 +22,7 @@ Partial Public Class frmServoConfigurations
         ' apply combobox positions to servo configurations
         frmMain.servoConfig.servoPositions(0, 0) = cboConfig0Servo0.SelectedIndex
         ' Indexes here are fixed at 0 to 7 in both dimensions. The Cancel loop is bounded by
-        ' numServoConfigurations and numServoPositions instead, so these assignments cover the
+        ' numServoConfigurations and numServos instead, so these assignments cover the
         ' same entries only while both counts are 8.
         frmMain.servoConfig.servoPositions(0, 1) = cboConfig0Servo1.SelectedIndex
         frmMain.servoConfig.servoPositions(0, 2) = cboConfig0Servo2.SelectedIndex
@@ -111,7 +111,7 @@ Partial Public Class frmServoConfigurations
             frmMain.servoConfig.configurationNames(config) = servoConfigBackup.configurationNames(config)
             ' Although this index is named pos, it walks the servo column, the same second index
             ' the OK handler fills from the Servo0 to Servo7 combos.
-            For pos As Integer = 0 To frmMain.numServoPositions - 1
+            For pos As Integer = 0 To frmMain.numServos - 1
                 frmMain.servoConfig.servoPositions(config, pos) = servoConfigBackup.servoPositions(config, pos)
             Next
         Next
