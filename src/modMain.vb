@@ -169,6 +169,8 @@ Module modMain
                 writePVStackTraceMutex.ReleaseMutex()
             End If
         Catch ex As Exception
+            ' Only the lines after WaitOne can throw, so the mutex is held here.
+            writePVStackTraceMutex.ReleaseMutex()
             MsgBox(ex.Message & vbNewLine & ex.StackTrace)
         End Try
     End Sub
