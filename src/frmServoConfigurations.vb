@@ -9,8 +9,8 @@ Partial Public Class frmServoConfigurations
     Private servoConfigBackup As frmMain.servoConfigurations
 
     ''' <summary>
-    ''' InitializeComponent creates every control field above. They stay Nothing until it returns,
-    ''' so any setup that touches them must come after this call.
+    ''' InitializeComponent creates every control field of frmServoConfigurations.Controls.Designer.vb.
+    ''' They stay Nothing until it returns, so any setup that touches them must come after this call.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
