@@ -33,7 +33,7 @@ Public Class frmMain
     Private blnReady As Boolean = False
     Private buttonGradientColor1 As Color = Color.White
     Private buttonGradientColor2 As Color = Color.LightGray
-    Dim clsIS As New clsDRAVIRIO(Me)
+    Dim clsDRAVIRIOController As New clsDRAVIRIO(Me)
     Dim clsCmdLine As New clsCmdLineInterfaceController
     ''' <summary>
     ''' Duty cycle is held as a fraction and shown on the sliders in thousandths. 249 / 1000 =
@@ -74,8 +74,8 @@ Public Class frmMain
         Try
             clsCmdLineInterfaceController.StopListeningForCommandLineArguments()
             ' Disconnect the DRAVIRIO controller
-            clsIS.Close_USB_Device()
-            If clsIS.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
+            clsDRAVIRIOController.Close_USB_Device()
+            If clsDRAVIRIOController.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
                 ' controller disconnected
             Else
                 MsgBox("Disconnecting from DRAVIRIO controller has failed!")
@@ -93,8 +93,8 @@ Public Class frmMain
             Dim blnCompleteList As Boolean = True
 
             ' Connect the DRAVIRIO controller
-            clsIS.Open_USB_Device_By_Description("DRAVIRIO_0")
-            If clsIS.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
+            clsDRAVIRIOController.Open_USB_Device_By_Description("DRAVIRIO_0")
+            If clsDRAVIRIOController.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
                 ' controller connected
             Else
                 MsgBox("Connection with DRAVIRIO controller has failed!")
@@ -104,24 +104,24 @@ Public Class frmMain
                 Exit Sub
             End If
             ' Reset the DRAVIRIO controller
-            clsIS.Reset_USB_Device()
-            If clsIS.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
+            clsDRAVIRIOController.Reset_USB_Device()
+            If clsDRAVIRIOController.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
                 ' controller reset OK
             Else
                 MsgBox("Reset of DRAVIRIO controller has failed!")
                 Exit Sub
             End If
             ' Purge the input buffer
-            clsIS.Purge_USB_Device_In()
-            If clsIS.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
+            clsDRAVIRIOController.Purge_USB_Device_In()
+            If clsDRAVIRIOController.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
                 ' input buffer purged
             Else
                 MsgBox("Input purge of DRAVIRIO controller has failed!")
                 Exit Sub
             End If
             ' Purge the output buffer
-            clsIS.Purge_USB_Device_Out()
-            If clsIS.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
+            clsDRAVIRIOController.Purge_USB_Device_Out()
+            If clsDRAVIRIOController.FT_Status = FTDIchip.FT_STATUS.FT_OK Then
                 ' output buffer purged
             Else
                 MsgBox("Output purge DRAVIRIO controller has failed!")
@@ -143,44 +143,44 @@ Public Class frmMain
 
             ' Update label names
             Dim servoName As String
-            servoName = clsIS.GetServoName(0)
+            servoName = clsDRAVIRIOController.GetServoName(0)
             lblServo0.Text = "Servo 0: " & servoName
             ' An empty name from the device keeps the default, which later selects the combo-box
             ' layout.
             If servoName.Length > 0 Then
                 servoNames(0) = servoName
             End If
-            servoName = clsIS.GetServoName(1)
+            servoName = clsDRAVIRIOController.GetServoName(1)
             lblServo1.Text = "Servo 1: " & servoName
             If servoName.Length > 0 Then
                 servoNames(1) = servoName
             End If
-            servoName = clsIS.GetServoName(2)
+            servoName = clsDRAVIRIOController.GetServoName(2)
             lblServo2.Text = "Servo 2: " & servoName
             If servoName.Length > 0 Then
                 servoNames(2) = servoName
             End If
-            servoName = clsIS.GetServoName(3)
+            servoName = clsDRAVIRIOController.GetServoName(3)
             lblServo3.Text = "Servo 3: " & servoName
             If servoName.Length > 0 Then
                 servoNames(3) = servoName
             End If
-            servoName = clsIS.GetServoName(4)
+            servoName = clsDRAVIRIOController.GetServoName(4)
             lblServo4.Text = "Servo 4: " & servoName
             If servoName.Length > 0 Then
                 servoNames(4) = servoName
             End If
-            servoName = clsIS.GetServoName(5)
+            servoName = clsDRAVIRIOController.GetServoName(5)
             lblServo5.Text = "Servo 5: " & servoName
             If servoName.Length > 0 Then
                 servoNames(5) = servoName
             End If
-            servoName = clsIS.GetServoName(6)
+            servoName = clsDRAVIRIOController.GetServoName(6)
             lblServo6.Text = "Servo 6: " & servoName
             If servoName.Length > 0 Then
                 servoNames(6) = servoName
             End If
-            servoName = clsIS.GetServoName(7)
+            servoName = clsDRAVIRIOController.GetServoName(7)
             lblServo7.Text = "Servo 7: " & servoName
             If servoName.Length > 0 Then
                 servoNames(7) = servoName
@@ -196,7 +196,7 @@ Public Class frmMain
             ' gap are neither shown nor stored, and servoPositionNumber counts only the contiguous
             ' ones.
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(0, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(0, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo0.Items.Add(servoPositionName)
@@ -219,7 +219,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo1.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(1, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(1, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo1.Items.Add(servoPositionName)
@@ -241,7 +241,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo2.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(2, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(2, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo2.Items.Add(servoPositionName)
@@ -262,7 +262,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo3.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(3, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(3, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo3.Items.Add(servoPositionName)
@@ -283,7 +283,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo4.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(4, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(4, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo4.Items.Add(servoPositionName)
@@ -304,7 +304,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo5.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(5, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(5, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo5.Items.Add(servoPositionName)
@@ -325,7 +325,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo6.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(6, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(6, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo6.Items.Add(servoPositionName)
@@ -346,7 +346,7 @@ Public Class frmMain
             blnCompleteList = True
             cboServo7.Items.Clear()
             For i As Integer = 0 To 7
-                Dim servoPositionName As String = clsIS.GetServoPositionName(7, i)
+                Dim servoPositionName As String = clsDRAVIRIOController.GetServoPositionName(7, i)
                 If blnCompleteList Then
                     If servoPositionName.Length > 0 Then
                         cboServo7.Items.Add(servoPositionName)
@@ -443,7 +443,7 @@ Public Class frmMain
                     cboServo0.Visible = False
                     lblServo0.Enabled = True
                     hsbServo0.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(0, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(0, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo0.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -459,7 +459,7 @@ Public Class frmMain
                     cboServo1.Visible = False
                     lblServo1.Enabled = True
                     hsbServo1.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(1, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(1, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo1.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -475,7 +475,7 @@ Public Class frmMain
                     cboServo2.Visible = False
                     lblServo2.Enabled = True
                     hsbServo2.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(2, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(2, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo2.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -491,7 +491,7 @@ Public Class frmMain
                     cboServo3.Visible = False
                     lblServo3.Enabled = True
                     hsbServo3.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(3, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(3, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo3.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -507,7 +507,7 @@ Public Class frmMain
                     cboServo4.Visible = False
                     lblServo4.Enabled = True
                     hsbServo4.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(4, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(4, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo4.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -523,7 +523,7 @@ Public Class frmMain
                     cboServo5.Visible = False
                     lblServo5.Enabled = True
                     hsbServo5.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(5, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(5, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo5.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -539,7 +539,7 @@ Public Class frmMain
                     cboServo6.Visible = False
                     lblServo6.Enabled = True
                     hsbServo6.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(6, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(6, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo6.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -555,7 +555,7 @@ Public Class frmMain
                     cboServo7.Visible = False
                     lblServo7.Enabled = True
                     hsbServo7.Value = servoDutyCycleMin
-                    clsIS.SetServoDutyCycle(7, servoDutyCycleMin / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(7, servoDutyCycleMin / servoDutyCycleScale)
                     txtServo7.Text = Format(servoDutyCycleMin / servoDutyCycleScale, "0.000")
                 End If
             Else
@@ -660,35 +660,35 @@ Public Class frmMain
                 Case 0
                     hsbServo0.Value = newPosition
                     txtServo0.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(0, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(0, newPosition / servoDutyCycleScale)
                 Case 1
                     hsbServo1.Value = newPosition
                     txtServo1.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(1, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(1, newPosition / servoDutyCycleScale)
                 Case 2
                     hsbServo2.Value = newPosition
                     txtServo2.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(2, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(2, newPosition / servoDutyCycleScale)
                 Case 3
                     hsbServo3.Value = newPosition
                     txtServo3.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(3, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(3, newPosition / servoDutyCycleScale)
                 Case 4
                     hsbServo4.Value = newPosition
                     txtServo4.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(4, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(4, newPosition / servoDutyCycleScale)
                 Case 5
                     hsbServo5.Value = newPosition
                     txtServo5.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(5, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(5, newPosition / servoDutyCycleScale)
                 Case 6
                     hsbServo6.Value = newPosition
                     txtServo6.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(6, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(6, newPosition / servoDutyCycleScale)
                 Case 7
                     hsbServo7.Value = newPosition
                     txtServo7.Text = newPosition / servoDutyCycleScale
-                    clsIS.SetServoDutyCycle(7, newPosition / servoDutyCycleScale)
+                    clsDRAVIRIOController.SetServoDutyCycle(7, newPosition / servoDutyCycleScale)
 
             End Select
         End If
@@ -701,35 +701,35 @@ Public Class frmMain
     ''' index.
     ''' </summary>
     Private Sub cboServo0_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo0.SelectedIndexChanged
-        clsIS.SetServoPosition(0, cboServo0.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(0, cboServo0.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo1.SelectedIndexChanged
-        clsIS.SetServoPosition(1, cboServo1.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(1, cboServo1.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo2.SelectedIndexChanged
-        clsIS.SetServoPosition(2, cboServo2.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(2, cboServo2.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo3.SelectedIndexChanged
-        clsIS.SetServoPosition(3, cboServo3.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(3, cboServo3.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo4.SelectedIndexChanged
-        clsIS.SetServoPosition(4, cboServo4.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(4, cboServo4.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo5.SelectedIndexChanged
-        clsIS.SetServoPosition(5, cboServo5.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(5, cboServo5.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo6.SelectedIndexChanged
-        clsIS.SetServoPosition(6, cboServo6.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(6, cboServo6.SelectedIndex)
         AvertControlFocus()
     End Sub
     Private Sub cboServo7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboServo7.SelectedIndexChanged
-        clsIS.SetServoPosition(7, cboServo7.SelectedIndex)
+        clsDRAVIRIOController.SetServoPosition(7, cboServo7.SelectedIndex)
         AvertControlFocus()
     End Sub
 
@@ -989,7 +989,7 @@ Public Class frmMain
     ''' The controller receives the duty cycle only when the drag ends, one command per drag.
     ''' </summary>
     Private Sub hsbServo0_EndScroll() Handles hsbServo0.EndScroll
-        clsIS.SetServoDutyCycle(0, hsbServo0.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(0, hsbServo0.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     ''' <summary>
@@ -1000,49 +1000,49 @@ Public Class frmMain
         txtServo0.Text = Format(hsbServo0.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo1_EndScroll() Handles hsbServo1.EndScroll
-        clsIS.SetServoDutyCycle(1, hsbServo1.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(1, hsbServo1.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo1_Scroll() Handles hsbServo1.Scroll
         txtServo1.Text = Format(hsbServo1.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo2_EndScroll() Handles hsbServo2.EndScroll
-        clsIS.SetServoDutyCycle(2, hsbServo2.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(2, hsbServo2.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo2_Scroll() Handles hsbServo2.Scroll
         txtServo2.Text = Format(hsbServo2.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo3_EndScroll() Handles hsbServo3.EndScroll
-        clsIS.SetServoDutyCycle(3, hsbServo3.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(3, hsbServo3.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo3_Scroll() Handles hsbServo3.Scroll
         txtServo3.Text = Format(hsbServo3.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo4_EndScroll() Handles hsbServo4.EndScroll
-        clsIS.SetServoDutyCycle(4, hsbServo4.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(4, hsbServo4.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo4_Scroll() Handles hsbServo4.Scroll
         txtServo4.Text = Format(hsbServo4.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo5_EndScroll() Handles hsbServo5.EndScroll
-        clsIS.SetServoDutyCycle(5, hsbServo5.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(5, hsbServo5.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo5_Scroll() Handles hsbServo5.Scroll
         txtServo5.Text = Format(hsbServo5.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo6_EndScroll() Handles hsbServo6.EndScroll
-        clsIS.SetServoDutyCycle(6, hsbServo6.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(6, hsbServo6.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo6_Scroll() Handles hsbServo6.Scroll
         txtServo6.Text = Format(hsbServo6.Value / servoDutyCycleScale, "0.000")
     End Sub
     Private Sub hsbServo7_EndScroll() Handles hsbServo7.EndScroll
-        clsIS.SetServoDutyCycle(7, hsbServo7.Value / servoDutyCycleScale)
+        clsDRAVIRIOController.SetServoDutyCycle(7, hsbServo7.Value / servoDutyCycleScale)
         AvertControlFocus()
     End Sub
     Private Sub hsbServo7_Scroll() Handles hsbServo7.Scroll
