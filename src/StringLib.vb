@@ -78,17 +78,16 @@ Module StringLib
         Dim tempArray As New ArrayList
         Dim remainder As String
         Dim length As Integer
-        Dim sourceString2 As String
 
-        sourceString2 = sourceString
-        While sourceString2.Contains(delimiter)
-            tempArray.Add(sourceString2.Substring(0, sourceString2.IndexOf(delimiter)))
+        remainder = sourceString
+        While remainder.Contains(delimiter)
+            tempArray.Add(remainder.Substring(0, remainder.IndexOf(delimiter)))
             ' Moving on by one character assumes a single-character delimiter. A longer
             ' delimiter leaves its remaining characters at the start of the next element.
-            length = sourceString2.Length - sourceString2.IndexOf(delimiter) - 1
-            sourceString2 = sourceString2.Substring(sourceString2.IndexOf(delimiter) + 1, length)
+            length = remainder.Length - remainder.IndexOf(delimiter) - 1
+            remainder = remainder.Substring(remainder.IndexOf(delimiter) + 1, length)
         End While
-        tempArray.Add(sourceString2) ' Add the last element
+        tempArray.Add(remainder) ' Add the last element
         Return CStr(tempArray(index))
     End Function
 

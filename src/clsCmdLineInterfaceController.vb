@@ -148,14 +148,14 @@ Public Class clsCmdLineInterfaceController
     Public Shared Sub ProcessCommandLineArguments(ByVal args() As String, ByVal script As String, Optional ByRef Sender As TCPIPClient = Nothing)
         Dim cmdInterfaceScript As String
 
-        Dim bNoWait As Boolean = True
+        Dim bShowErrors As Boolean = True
         Dim iIndex As Integer
 
         If args.Count = 0 Then Exit Sub
 
         For Each Arg As String In args
             If GetCommandType(Arg) = CommandType.Silent Then
-                bNoWait = False
+                bShowErrors = False
                 Exit For
             End If
         Next
@@ -180,13 +180,13 @@ Public Class clsCmdLineInterfaceController
 
                 Case CommandType.Parameter
                     ' Already been processed
-                    If bNoWait Then
+                    If bShowErrors Then
                         MsgBox("Unexpected parameter, """ & argString & """, found when a command was expected.", MsgBoxStyle.Exclamation, "External Command Handler")
                     End If
                 Case CommandType.Ignore
                     ' Do nothing
                 Case CommandType.NoOp
-                    If bNoWait Then
+                    If bShowErrors Then
                         MsgBox("Unexpected command, """ & argString & """, is not recognized.", MsgBoxStyle.Exclamation, "External Command Handler")
                     End If
                 Case CommandType.Help

@@ -67,16 +67,16 @@ Public Class clsDRAVIRIO
                                                 String.Empty, String.Empty, String.Empty, String.Empty}}
 
     ''' <summary>
-    ''' Returns data with sigDigits decimal places. Any value outside 0 to 3 gives four places, e.g.
+    ''' Returns data with decimalPlaces decimal places. Any value outside 0 to 3 gives four places, e.g.
     ''' FormatLength(3, 1.5) is "1.500" and FormatLength(9, 1.5) is "1.5000". The decimal separator
     ''' follows the current culture. If Format throws, the message is shown and Nothing is returned.
     ''' </summary>
-    Private Function FormatLength(ByVal sigDigits As Integer, _
+    Private Function FormatLength(ByVal decimalPlaces As Integer, _
                                   ByVal data As Double) As String
 
         Try
             Dim str As String = String.Empty
-            Select Case sigDigits
+            Select Case decimalPlaces
                 Case 0
                     str = Format(data, "0")
                 Case 1
@@ -199,11 +199,11 @@ Public Class clsDRAVIRIO
                 Next
                 Select Case command.Substring(0, 2)
                     Case "Ac"
-                        Dim decimalPos As Double
+                        Dim dutyChangeRate As Double
                         ' The reply must start with a five-character number such as "1.500".
                         ' Otherwise CDbl throws into the catch. Replies to set commands with this
                         ' code are parsed here too.
-                        decimalPos = CDbl(response.Substring(0, 5))
+                        dutyChangeRate = CDbl(response.Substring(0, 5))
                     Case "Si"
                         Dim decimal_pos(7) As Integer
                         Dim tempNumber As Double = 0.0

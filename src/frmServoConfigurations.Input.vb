@@ -109,10 +109,8 @@ Partial Public Class frmServoConfigurations
         For config As Integer = 0 To frmMain.numServoConfigurations - 1
             ' Names and positions are restored together, one configuration at a time.
             frmMain.servoConfig.configurationNames(config) = servoConfigBackup.configurationNames(config)
-            ' Although this index is named pos, it walks the servo column, the same second index
-            ' the OK handler fills from the Servo0 to Servo7 combos.
-            For pos As Integer = 0 To frmMain.numServos - 1
-                frmMain.servoConfig.servoPositions(config, pos) = servoConfigBackup.servoPositions(config, pos)
+            For servo As Integer = 0 To frmMain.numServos - 1
+                frmMain.servoConfig.servoPositions(config, servo) = servoConfigBackup.servoPositions(config, servo)
             Next
         Next
 
