@@ -1,6 +1,3 @@
-Imports QuateVia.modMain
-Imports System.IO.Ports
-Imports System
 Imports System.Threading
 ''' <summary>
 ''' Drives the accessory through the inherited FTDI USB calls: each request is sent as a short text

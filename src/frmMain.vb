@@ -1,10 +1,8 @@
 Option Explicit On
 
-Imports System.Drawing.Drawing2D
 Imports System.IO
 Imports System.Xml
 Imports System.Text
-Imports DragonControls
 
 ''' <summary>
 ''' Main window. Connects to the controller on load, shows each servo as a list of named positions
