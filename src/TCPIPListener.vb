@@ -61,14 +61,9 @@ Public Class TCPIPListener
     Private Sub DoListen()
         Try
             WritePVStackTrace(Environment.StackTrace)
-            Dim sLocalHostName As String
-            sLocalHostName = System.Net.Dns.GetHostName()
-            Dim sLocalIP As String
-
-            sLocalIP = "0.0.0.0"
 
             'create the listening socket...
-            m_oListener = New System.Net.Sockets.TcpListener(System.Net.IPAddress.Parse(sLocalIP), m_iPortNumber)
+            m_oListener = New System.Net.Sockets.TcpListener(System.Net.IPAddress.Any, m_iPortNumber)
             m_oListener.Start()
             ' Pending is polled so AcceptTcpClient never blocks. This lets m_stopping be checked
             ' at least every 1.2 s (1000 ms plus 200 ms when idle).

@@ -195,11 +195,9 @@ Public Class clsCmdLineInterfaceController
 
 
                 Case CommandType.MessageToOperator
-                    Dim action As Integer = 1
-                    Dim options As MsgBoxStyle = MsgBoxStyle.OkCancel
                     Dim text As String = GetParameter(args, iIndex)
 
-                    action = CInt(MsgBox(text, options, "Hit OK or CANCEL to continue"))
+                    MsgBox(text, MsgBoxStyle.OkCancel, "Hit OK or CANCEL to continue")
 
                 Case CommandType.ServoPosition
                     Dim servoNumber As Integer

@@ -37,7 +37,7 @@ Public Class frmMain
     ''' Duty cycle is held as a fraction and shown on the sliders in thousandths. 249 / 1000 =
     ''' 0.249, so after load the slider range is 0 to 249, overriding the 250 set in the designer.
     ''' </summary>
-    Private servoDutyCycleMax As Double = 249.0 / 1000
+    Private servoDutyCycleMax As Double = 249.0 / servoDutyCycleScale
     Private servoDutyCycleMin As Double = 0.0
     ''' <summary>
     ''' Slider units per unit of duty cycle; a slider value of 125 is a duty cycle of 0.125.
@@ -952,7 +952,6 @@ Public Class frmMain
         xwServoConfigurations = New XmlTextWriter(servoConfigFile, Encoding.UTF8)
         xwServoConfigurations.Formatting = Formatting.Indented
         'Write the XML declaration 
-        xwServoConfigurations.Formatting = Formatting.Indented
         xwServoConfigurations.WriteStartDocument()
         ' Write the root and configurations nodes 
         xwServoConfigurations.WriteStartElement("DRAVIRIOController")
