@@ -47,7 +47,7 @@ Public Class frmMain
     ''' Number of stored configurations; also the number of ServoConfig elements written and the
     ''' most that are read.
     ''' </summary>
-    Public numServoConfigurations = 8
+    Public Shared numServoConfigurations As Integer = 8
     Public Shared servoConfig As servoConfigurations
     ''' <summary>
     ''' Row k of servoPositions holds the position index of each servo for configurationNames(k).
